@@ -34,7 +34,7 @@ Public Class CDBTools
     Public Overloads Sub GetControls(ByVal frm As System.Windows.Forms.Control)
         MyBase.GetControls(frm)
     End Sub
-    Private Sub GetControlsValue(ByVal ContainerControl As Control, ByVal sTableName As String)
+    Private Overloads Sub GetControlsValue(ByVal ContainerControl As Control, ByVal sTableName As String)
         Dim oTable As CTable
         oTable = Tables(ContainerControl, sTableName)
         GetControlsValue(oTable)
