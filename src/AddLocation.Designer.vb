@@ -34,7 +34,7 @@ Partial Class AddLocation
         'lblSubOutlet
         '
         Me.lblSubOutlet.Location = New System.Drawing.Point(12, 15)
-        Me.lblSubOutlet.Size = New System.Drawing.Size(120, 13)
+        Me.lblSubOutlet.Size = New System.Drawing.Size(120, 17)
         Me.lblSubOutlet.Text = "Sub-outlet Number:"
         '
         'txt_LOCATION_SUB_OUTLET_NUMBER
@@ -49,7 +49,7 @@ Partial Class AddLocation
         'lblAddress
         '
         Me.lblAddress.Location = New System.Drawing.Point(12, 41)
-        Me.lblAddress.Size = New System.Drawing.Size(120, 13)
+        Me.lblAddress.Size = New System.Drawing.Size(120, 17)
         Me.lblAddress.Text = "Address:"
         '
         'txt_LOCATION_ADDRESS
@@ -63,7 +63,7 @@ Partial Class AddLocation
         'lblCity
         '
         Me.lblCity.Location = New System.Drawing.Point(12, 67)
-        Me.lblCity.Size = New System.Drawing.Size(120, 13)
+        Me.lblCity.Size = New System.Drawing.Size(120, 17)
         Me.lblCity.Text = "City:"
         '
         'txt_LOCATION_CITY
@@ -77,7 +77,7 @@ Partial Class AddLocation
         'lblState
         '
         Me.lblState.Location = New System.Drawing.Point(310, 67)
-        Me.lblState.Size = New System.Drawing.Size(40, 13)
+        Me.lblState.Size = New System.Drawing.Size(40, 17)
         Me.lblState.Text = "State:"
         '
         'cmbState
@@ -91,7 +91,7 @@ Partial Class AddLocation
         'lblZipCode
         '
         Me.lblZipCode.Location = New System.Drawing.Point(12, 93)
-        Me.lblZipCode.Size = New System.Drawing.Size(120, 13)
+        Me.lblZipCode.Size = New System.Drawing.Size(120, 17)
         Me.lblZipCode.Text = "Zip code:"
         '
         'msk_LOCATION_ZIP_CODE
@@ -106,12 +106,12 @@ Partial Class AddLocation
         'lblCounty
         '
         Me.lblCounty.Location = New System.Drawing.Point(230, 93)
-        Me.lblCounty.Size = New System.Drawing.Size(210, 13)
+        Me.lblCounty.Size = New System.Drawing.Size(210, 17)
         '
         'lblTaxCode
         '
         Me.lblTaxCode.Location = New System.Drawing.Point(12, 119)
-        Me.lblTaxCode.Size = New System.Drawing.Size(125, 13)
+        Me.lblTaxCode.Size = New System.Drawing.Size(125, 17)
         Me.lblTaxCode.Text = "District Tax Area Code:"
         '
         'DistrictTaxAreaCode

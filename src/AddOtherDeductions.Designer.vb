@@ -48,7 +48,7 @@ Partial Class AddOtherDeductions
         '
         Me.lblTotal.Location = New System.Drawing.Point(8, 218)
         Me.lblTotal.Name = "lblTotal"
-        Me.lblTotal.Size = New System.Drawing.Size(250, 13)
+        Me.lblTotal.Size = New System.Drawing.Size(250, 17)
         Me.lblTotal.Text = "Total: 0"
         '
         'cmdOK

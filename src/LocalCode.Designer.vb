@@ -29,16 +29,16 @@ Partial Class LocalCode
         'labels and combos of the four quarters
         '
         Me.lblQuarter1.Location = New System.Drawing.Point(8, 11)
-        Me.lblQuarter1.Size = New System.Drawing.Size(70, 13)
+        Me.lblQuarter1.Size = New System.Drawing.Size(70, 17)
         Me.lblQuarter1.Text = "Quarter 1:"
         Me.lblQuarter2.Location = New System.Drawing.Point(8, 38)
-        Me.lblQuarter2.Size = New System.Drawing.Size(70, 13)
+        Me.lblQuarter2.Size = New System.Drawing.Size(70, 17)
         Me.lblQuarter2.Text = "Quarter 2:"
         Me.lblQuarter3.Location = New System.Drawing.Point(8, 65)
-        Me.lblQuarter3.Size = New System.Drawing.Size(70, 13)
+        Me.lblQuarter3.Size = New System.Drawing.Size(70, 17)
         Me.lblQuarter3.Text = "Quarter 3:"
         Me.lblQuarter4.Location = New System.Drawing.Point(8, 92)
-        Me.lblQuarter4.Size = New System.Drawing.Size(70, 13)
+        Me.lblQuarter4.Size = New System.Drawing.Size(70, 17)
         Me.lblQuarter4.Text = "Quarter 4:"
         Me.cmbQuarter1.ComboStyle = Janus.Windows.EditControls.ComboStyle.DropDownList
         Me.cmbQuarter1.Location = New System.Drawing.Point(80, 8)

@@ -25,8 +25,7 @@ Public Class MainForm
     End Sub
 
     Private Sub cmdNewClient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNewClient.Click
-        Dim frm As New ClientInformation
-        frm.ShowClientInformationForm(Nothing)
+        ShowClient(Nothing)
     End Sub
 
     Private Sub cmdEditClient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEditClient.Click, lvClients.DoubleClick
@@ -34,8 +33,15 @@ Public Class MainForm
             MsgBox("Please select a client.", MsgBoxStyle.Exclamation, MessageCaption)
             Return
         End If
-        Dim frm As New ClientInformation
-        frm.ShowClientInformationForm(oClients(CInt(lvClients.SelectedItems(0).Text)))
+        ShowClient(oClients(CInt(lvClients.SelectedItems(0).Text)))
+    End Sub
+
+    Private Sub ShowClient(ByVal oClient As CClient)
+        Using frm As New ClientInformation
+            frm.ShowClientInformationForm(oClient)
+        End Using
+        ' The client screen ends its dialog by hiding itself, after which Mono leaves this window disabled.
+        Me.Enabled = True
     End Sub
 
     Private Sub cmdImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImport.Click

@@ -30,11 +30,18 @@ Public Class Gui
                               done.Set()
                           End Try
                       End Sub)
-            If Not done.Wait(TimeSpan.FromSeconds(90)) Then Throw New TimeoutException("The forms did not finish.")
+            If Not done.Wait(TimeSpan.FromSeconds(60)) Then
+                ' Closes what is left open, so the next test gets the thread back.
+                oMarshal.BeginInvoke(New MethodInvoker(AddressOf CloseAll))
+                done.Wait(TimeSpan.FromSeconds(10))
+                Throw New TimeoutException("The forms did not finish; left open: " & oOpen)
+            End If
         End Using
         Dim oLeft As KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)) = Nothing
         Dim iLeft As Integer = oAnswers.Count
         While oAnswers.TryDequeue(oLeft) : End While
+        If oError Is Nothing Then oError = oAnswerError
+        oAnswerError = Nothing
         If oError IsNot Nothing Then ExceptionDispatchInfo.Capture(oError).Throw()
         Assert.True(iLeft = 0, iLeft & " expected dialog(s) never showed.")
     End Sub
@@ -63,7 +70,12 @@ Public Class Gui
         Return If(oField Is Nothing, "", CStr(oField.GetValue(f)))
     End Function
 
+    Private Shared oMarshal As Control
+    Private Shared oOpen As String = ""
+
     Private Shared Sub Pump()
+        oMarshal = New Control
+        oMarshal.CreateControl()
         Dim oTimer As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler oTimer.Tick, AddressOf OnTick
         oTimer.Start()
@@ -73,6 +85,7 @@ Public Class Gui
     End Sub
 
     Private Shared Sub OnTick(ByVal sender As Object, ByVal e As EventArgs)
+        oOpen = String.Join(", ", Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).Select(Function(f) f.GetType().Name & " '" & f.Text & "'"))
         Dim oAnswer As KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)) = Nothing
         If Not oAnswers.TryPeek(oAnswer) Then Return
         Dim oFront As Form = Nothing
@@ -81,6 +94,26 @@ Public Class Gui
         Next
         If oFront Is Nothing OrElse Not oAnswer.Key(oFront) Then Return
         oAnswers.TryDequeue(oAnswer)
-        oAnswer.Value.Invoke(oFront)
+        ' The answer runs from the message loop, not inside the tick, so that a dialog it opens
+        ' can be answered by the next ticks.
+        oMarshal.BeginInvoke(New MethodInvoker(Sub()
+                                                   Try
+                                                       oAnswer.Value.Invoke(oFront)
+                                                   Catch ex As Exception
+                                                       ' A failed check ends the test: its forms close so that the test's body returns.
+                                                       oAnswerError = ex
+                                                       CloseAll()
+                                                   End Try
+                                               End Sub))
+    End Sub
+
+    Private Shared oAnswerError As Exception
+
+    Private Shared Sub CloseAll()
+        Dim oLeft As KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)) = Nothing
+        While oAnswers.TryDequeue(oLeft) : End While
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
+            If f.Modal Then f.DialogResult = DialogResult.Cancel Else f.Close()
+        Next
     End Sub
 End Class

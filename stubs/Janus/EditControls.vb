@@ -157,9 +157,21 @@ Namespace Janus.Windows.EditControls
         Inherits ComboBox
         Public Property VisualStyle As Janus.Windows.UI.VisualStyle
         Private ReadOnly mItems As UIComboBoxItemCollection
+        Private mLastText As String = ""
 
         Public Sub New()
             mItems = New UIComboBoxItemCollection(Me)
+        End Sub
+
+        ''' <summary>Picking an item changes the text, so it raises TextChanged as typing does.</summary>
+        Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
+            MyBase.OnSelectedIndexChanged(e)
+            If Text <> mLastText Then OnTextChanged(EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
+            mLastText = Text
+            MyBase.OnTextChanged(e)
         End Sub
 
         Public Shadows ReadOnly Property Items As UIComboBoxItemCollection
