@@ -163,7 +163,7 @@ Namespace Janus.Windows.GridEX
             ElseIf TypeOf dataSource Is DataTable Then
                 table = DirectCast(dataSource, DataTable)
             End If
-            DataSource = table
+            Me.DataSource = table
             RootTable.Columns.Load(table, Me)
             ClearSelection()
             If Rows.Count > 0 Then CurrentCell = Rows(0).Cells(FirstVisibleColumnIndex())
