@@ -112,7 +112,7 @@ Partial Class AddLocation
         '
         Me.lblTaxCode.Location = New System.Drawing.Point(12, 119)
         Me.lblTaxCode.Size = New System.Drawing.Size(125, 17)
-        Me.lblTaxCode.Text = "District Tax Area Code:"
+        Me.lblTaxCode.Text = "District Tax Code:"
         '
         'DistrictTaxAreaCode
         '
@@ -149,7 +149,7 @@ Partial Class AddLocation
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "AddLocation"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Location"
         Me.ResumeLayout(False)
 
