@@ -35,6 +35,11 @@ Public Class DataTests
                     oDB.InsertData(pnl, "CLIENT")
                     Assert.Equal(id + 1, oDB.GetMaxID("CLIENT", "CLIENT_ID"))
                     Assert.Equal("Golf Gear|BTA", Db.Value(strRoot, "select BUSINESS_NAME || '|' || TAX_FORM from CLIENT where CLIENT_ID=?", id + 1))
+                    oDB.InsertSQL("insert into STATE (STATE_CODE) values ('ZZ')")
+                    Dim oReader = oDB.LoadToDataReader("STATE", "STATE_CODE", "STATE_CODE='ZZ'")
+                    Assert.True(oReader.Read())
+                    Assert.Equal("ZZ", oReader("STATE_CODE"))
+                    oReader.Close()
                     oDB.DeleteData("CLIENT", "CLIENT_ID=" & id)
                     Assert.Equal("1", Db.Value(strRoot, "select count(*) from CLIENT"))
                     ' No row: the boxes are cleared.
