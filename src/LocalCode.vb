@@ -38,9 +38,10 @@ Public Class LocalCode
     End Sub
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
+        Dim aCombos() As Janus.Windows.EditControls.UIComboBox = QuarterCombos()
         Dim aCodes(3) As String
         For j As Integer = 1 To 4
-            aCodes(j - 1) = "(" & CStr(QuarterCombos()(j - 1).Items(QuarterCombos()(j - 1).SelectedIndex).Value) & "-" & j & ")"
+            aCodes(j - 1) = "(" & CStr(aCombos(j - 1).Items(aCombos(j - 1).SelectedIndex).Value) & "-" & j & ")"
         Next
         LocationLocalTax = String.Join(" ", aCodes)
     End Sub
