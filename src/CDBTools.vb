@@ -302,6 +302,7 @@ Public Class CDBTools
     Public Sub LoadToCombo(ByVal tableName As String, ByVal combo As Janus.Windows.GridEX.EditControls.MultiColumnCombo, ByVal fieldSelect As String, ByVal fieldShow As String, Optional ByVal fieldHide As String = "", Optional ByVal Condition As String = "")
         Dim dataset As New DataSet
         dataset = LoadToDataset(tableName, fieldSelect, Condition)
+        If dataset Is Nothing Then Exit Sub
         Dim datatable As DataTable = dataset.Tables(0)
         With combo
             .DataSource = datatable
@@ -328,6 +329,7 @@ Public Class CDBTools
             fieldValue = fieldShow
         End If
         dataset = LoadToDataset(tableName, fieldSelect, Condition)
+        If dataset Is Nothing Then Exit Sub
         datatable = dataset.Tables(0)
         combo.Items.Clear()
         For i = 0 To datatable.Rows.Count - 1

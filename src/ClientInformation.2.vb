@@ -163,7 +163,7 @@ Partial Public Class ClientInformation
         chkSchB.Checked = False
         chkSchT.Checked = False
         chkMultiDistricts.Checked = False
-        For i As Byte = 0 To strVisibleCode.Length - 1
+        For i As Integer = 0 To strVisibleCode.Length - 1
             Select Case strVisibleCode.Substring(i, 1)
                 Case "E"
                     chk401ez.Checked = True

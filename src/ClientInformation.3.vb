@@ -166,11 +166,11 @@ Partial Public Class ClientInformation
 
         oClient = MainForm.oClients(CInt(strTempCLIENT_ID))
 
-        ' Saved PDFs whose names start with the client ID are deleted, top level only, so they get
-        ' regenerated from the changed data.
+        ' Saved PDFs whose names start with the client ID and no further digit are deleted, top
+        ' level only, so they get regenerated from the changed data.
         For Each FileName As String In My.Computer.FileSystem.GetFiles( _
         GetSavedFormPath, Microsoft.VisualBasic.FileIO.SearchOption.SearchTopLevelOnly, strTempCLIENT_ID & "*.pdf")
-            My.Computer.FileSystem.DeleteFile(FileName)
+            If Not Char.IsDigit(IO.Path.GetFileName(FileName), strTempCLIENT_ID.Length) Then My.Computer.FileSystem.DeleteFile(FileName)
         Next
 
     End Sub

@@ -74,6 +74,7 @@ Public Class DistrictTaxAreaCode
         If (frmLocalCode.ShowDialog() = Windows.Forms.DialogResult.OK) Then
             cbDistrictTaxAreaCode.Text = frmLocalCode.LocationLocalTax
         End If
+        frmLocalCode.Dispose()
     End Sub
 
     Private Sub cbDistrictTaxAreaCode_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cbDistrictTaxAreaCode.KeyDown

@@ -96,6 +96,7 @@ Module MGeneral
                     New Object() {Nothing, Nothing, Nothing, Nothing})
             Catch ex As Exception
                 MsgBox("File Error !", MsgBoxStyle.Critical)
+                oConnValue.Connection.Close()
                 Exit Function
             End Try
             Dim Found As Boolean = False
@@ -125,6 +126,7 @@ Module MGeneral
                     New Object() {Nothing, Nothing, Nothing, Nothing})
             Catch ex As Exception
                 MsgBox("File Error !", MsgBoxStyle.Critical)
+                oConnValue.Connection.Close()
                 Return ""
             End Try
             Dim Found As Boolean = False
@@ -139,9 +141,11 @@ Module MGeneral
             If Found Then
                 Dim oDR As DataRow
                 oDR = oConnValue.LoadToDataRow("VERSION", "VERSION", "1=1")
+                oConnValue.Connection.Close()
                 Dim strVersion As String = CStr(oDR(0))
                 Return strVersion
             Else
+                oConnValue.Connection.Close()
                 Return ""
             End If
         Else
@@ -220,15 +224,14 @@ Module MGeneral
 
     Public Function SaveTextToFile(ByVal strData As String, _
         ByVal FullPath As String, _
-        Optional ByVal ErrInfo As String = "") As Boolean
+        Optional ByRef ErrInfo As String = "") As Boolean
 
         Dim bAns As Boolean = False
 
-        Dim objReader As StreamWriter
         Try
-            objReader = New StreamWriter(FullPath)
-            objReader.Write(strData)
-            objReader.Close()
+            Using objReader As New StreamWriter(FullPath)
+                objReader.Write(strData)
+            End Using
             bAns = True
         Catch ex As Exception
             ErrInfo = ex.Message
@@ -375,7 +378,7 @@ Module MGeneral
         If ds.Tables(0).Rows.Count > 0 Then
             strCounty = ds.Tables(0).Rows(0).Item("COUNTYNAME")
             For i = 1 To ds.Tables(0).Rows.Count - 1
-                strCounty = strCounty & "or " & ds.Tables(0).Rows(i).Item("COUNTYNAME")
+                strCounty = strCounty & " or " & ds.Tables(0).Rows(i).Item("COUNTYNAME")
             Next
             strCounty = "County: " & strCounty
         End If

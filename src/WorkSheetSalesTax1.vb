@@ -11,6 +11,7 @@ Public Class WorkSheetSalesTax1
             txt_SALETAX_LINE_90.Text = frm_AddOtherDeductions.TotalOtherDeductions
             txt_TAXRETURN_OTHER.Text = frm_AddOtherDeductions.OtherDeductions
         End If
+        frm_AddOtherDeductions.Dispose()
 
         txt_TAXRETURN_ROUNDING.Focus()
 

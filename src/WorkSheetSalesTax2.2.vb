@@ -36,6 +36,7 @@ Partial Public Class WorkSheetSalesTax2
             txt_SALETAX_LINE_90_A.Text = cri.TotalOtherDeductions
             txt_TAXRETURN_OTHER_A.Text = cri.OtherDeductions
         End If
+        cri.Dispose()
         cmdAddDuductionsB.Focus()
     End Sub
 
@@ -48,6 +49,7 @@ Partial Public Class WorkSheetSalesTax2
             txt_SALETAX_LINE_90.Text = cri.TotalOtherDeductions
             txt_TAXRETURN_OTHER.Text = cri.OtherDeductions
         End If
+        cri.Dispose()
         txt_TAXRETURN_ROUNDING.Focus()
     End Sub
 

@@ -472,7 +472,7 @@ Partial Class WorkSheetSalesTax2
         Me.txt_SALETAX_LINE_1_C.TabIndex = 271
         Me.txt_SALETAX_LINE_1_C.Tag = ""
         Me.txt_SALETAX_LINE_1_C.Text = "0"
-        Me.txt_SALETAX_LINE_1_C.ValueType = Janus.Windows.GridEX.NumericEditValueType.Currency
+        Me.txt_SALETAX_LINE_1_C.ValueType = Janus.Windows.GridEX.NumericEditValueType.Integer
         Me.txt_SALETAX_LINE_1_C.VisualStyle = Janus.Windows.GridEX.VisualStyle.Office2007
         '
         'Label55

@@ -111,6 +111,7 @@ Public Class ClientTests
                     Db.Rows(strRoot, "update LOCATION set LOCAL_CODE='(000-1) (000-2) (000-3) (000-4)'")
                     File.WriteAllText(strRoot & "SavedForm/" & id & "_401A.pdf", "%PDF-1.4")
                     File.WriteAllText(strRoot & "SavedForm/9" & id & "_401A.pdf", "%PDF-1.4")
+                    File.WriteAllText(strRoot & "SavedForm/" & id & "0_401A.pdf", "%PDF-1.4")
                     Dim frm As MainForm = Program.Start(strRoot)
                     Dim shown As New List(Of String)
                     ' The stored code differs from the ZIP's: the screen offers the looked-up one.
@@ -134,6 +135,19 @@ Public Class ClientTests
                     Assert.Equal("(340-1) (340-2) (347-3) (347-4)", Db.Value(strRoot, "select LOCAL_CODE from LOCATION where MASTER='YES'"))
                     Assert.False(File.Exists(strRoot & "SavedForm/" & id & "_401A.pdf"))
                     Assert.True(File.Exists(strRoot & "SavedForm/9" & id & "_401A.pdf"))
+                    Assert.True(File.Exists(strRoot & "SavedForm/" & id & "0_401A.pdf"))
+                    ' An empty stored tax form shows Schedule A alone.
+                    Db.Rows(strRoot, "update CLIENT set TAX_FORM=''")
+                    Gui.Answer(Of ClientInformation)(Sub(f)
+                                                          Assert.True(f.chkSchA.Checked)
+                                                          Assert.False(f.chkSchB.Checked Or f.chk401ez.Checked)
+                                                          f.cmdClose.PerformClick()
+                                                      End Sub)
+                    Gui.AnswerMessage("No", shown)
+                    frm.lvClients.Items(0).Selected = True
+                    frm.cmdEditClient.PerformClick()
+                    ' The boxes now read "A", so closing asks to save.
+                    Assert.Contains("Do you want to save changes?", shown(1))
                 End Sub)
     End Sub
 

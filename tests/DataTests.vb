@@ -58,6 +58,10 @@ Public Class DataTests
                     oDB.LoadToCombo("STATE", cmb, "STATE_CODE", "", "", "STATE_CODE like 'C%'")
                     Assert.Equal(3, cmb.Items.Count)
                     Assert.Equal("CA", cmb.Text)
+                    ' A failed query shows its message and leaves the combo as it was.
+                    Gui.AnswerMessage("OK")
+                    oDB.LoadToCombo("NO_SUCH_TABLE", cmb, "STATE_CODE")
+                    Assert.Equal(3, cmb.Items.Count)
                     Dim mcc As New MultiColumnCombo
                     Dim frm As New Form
                     frm.Controls.Add(mcc)
@@ -65,6 +69,9 @@ Public Class DataTests
                     Assert.Equal(5, mcc.DropDownList.RecordCount)
                     Assert.False(mcc.DropDownList.Columns("LOCAL_CODE_ID").Visible)
                     Assert.Equal("SACRAMENTO COUNTY", mcc.Text)
+                    Gui.AnswerMessage("OK")
+                    oDB.LoadToCombo("NO_SUCH_TABLE", mcc, "LOCAL_CODE_ID", "LOCAL_CODE_ID")
+                    Assert.Equal(5, mcc.DropDownList.RecordCount)
                     Dim grd As New Janus.Windows.GridEX.GridEX
                     frm.Controls.Add(grd)
                     grd.SetDataBinding(oDB.LoadToDataset("LOCATION"), "LOCATION")
@@ -88,6 +95,10 @@ Public Class DataTests
                     Assert.Equal("7.0", GetMitaLiaVersion(GetDBPath()))
                     Assert.False(isMitaLiaDatabase(strRoot & "Backup\none.mdb"))
                     Assert.Equal("", GetMitaLiaVersion(strRoot & "Backup\none.mdb"))
+                    ' The file is let go once its version is read.
+                    File.Copy(GetDBPath(), strRoot & "Backup/old.mdb")
+                    Assert.Equal("7.0", GetMitaLiaVersion(strRoot & "Backup\old.mdb"))
+                    Assert.Equal(0, Db.OpenHandles(strRoot & "Backup/old.mdb"))
                     Db.Rows(strRoot, "drop table VERSION")
                     Assert.False(isMitaLiaDatabase(GetDBPath()))
                 End Sub)
@@ -104,7 +115,7 @@ Public Class DataTests
                     Dim strRoot As String = Program.NewRoot()
                     Db.Rows(strRoot, "insert into ZIPCODE values ('95630', 'FOLSOM', 'PLACER')")
                     Program.Start(strRoot)
-                    Assert.Equal("County: PLACERor SACRAMENTO", getCounty("95630"))
+                    Assert.Equal("County: PLACER or SACRAMENTO", getCounty("95630"))
                     Assert.Equal("", getCounty("00000"))
                 End Sub)
     End Sub

@@ -28,4 +28,14 @@ Public Class Db
         Rows(strRoot, "insert into LOCATION (CLIENT_ID, SUB_OUTLET_NUMBER, ADDRESS, CITY, STATE, ZIP_CODE, LOCAL_CODE, CITY_CODE, BIZ_CODE, DISTRICT_CODE, MASTER) values (?, '0000', '1 Main St', 'SACRAMENTO', 'CA', ?, ?, '00001', '0001', '0000', 'YES')", id, zip, "(340-1) (340-2) (347-3) (347-4)")
         Return id
     End Function
+
+    ''' <summary>How many of this process's open file handles are on the file (from /proc/self/fd).</summary>
+    Public Shared Function OpenHandles(ByVal strFile As String) As Integer
+        Dim strFull As String = Path.GetFullPath(strFile.Replace("\", "/"))
+        Dim buf(4095) As Byte
+        Return Directory.GetFileSystemEntries("/proc/self/fd").Count(
+            Function(fd) System.Text.Encoding.UTF8.GetString(buf, 0, Math.Max(0, readlink(fd, buf, New IntPtr(buf.Length)).ToInt32())) = strFull)
+    End Function
+
+    Private Declare Function readlink Lib "libc" (ByVal path As String, ByVal buf() As Byte, ByVal size As IntPtr) As IntPtr
 End Class

@@ -156,7 +156,7 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Function Fill(ByVal dataSet As DataSet, ByVal srcTable As String) As Integer
-            Using adapter As New SqliteDataAdapter(mCommand.ToSqlite())
+            Using cmd As SqliteCommand = mCommand.ToSqlite(), adapter As New SqliteDataAdapter(cmd)
                 Return adapter.Fill(dataSet, srcTable)
             End Using
         End Function
