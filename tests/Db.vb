@@ -31,7 +31,7 @@ Public Class Db
 
     ''' <summary>How many of this process's open file handles are on the file (from /proc/self/fd).</summary>
     Public Shared Function OpenHandles(ByVal strFile As String) As Integer
-        Dim strFull As String = Path.GetFullPath(strFile.Replace("\", "/"))
+        Dim strFull As String = Path.GetFullPath(strFile)
         Dim buf(4095) As Byte
         Return Directory.GetFileSystemEntries("/proc/self/fd").Count(
             Function(fd) System.Text.Encoding.UTF8.GetString(buf, 0, Math.Max(0, readlink(fd, buf, New IntPtr(buf.Length)).ToInt32())) = strFull)
