@@ -286,7 +286,6 @@ Public Class CDBTools
 
     Public Sub DoLoadComboGrid(ByVal TableName As String, ByVal FieldName As String, ByVal grd As Janus.Windows.GridEX.GridEX, ByVal columnIndex As Integer, Optional ByVal condition As String = "")
         Dim oDataset As New DataSet
-        Dim sql_MoTa As String = ""
         Dim column As Janus.Windows.GridEX.GridEXColumn
         column = grd.RootTable.Columns(columnIndex)
         Try
@@ -403,7 +402,6 @@ Public Class CField
         If TypeOf RefControl Is TextBox Or TypeOf RefControl Is MaskedTextBox _
             Or TypeOf RefControl Is Janus.Windows.GridEX.EditControls.MaskedEditBox _
             Or TypeOf RefControl Is ComboBox _
-            Or TypeOf RefControl Is Janus.Windows.GridEX.EditControls.EditBox _
             Or TypeOf RefControl Is Janus.Windows.GridEX.EditControls.EditBox _
             Or TypeOf RefControl Is Janus.Windows.GridEX.EditControls.MultiColumnCombo _
             Or TypeOf RefControl Is UIComboBox _

@@ -51,8 +51,7 @@ Partial Public Class ClientInformation
                 strReturnTaxCode = getTaxCode(strZipCodeTaxCode, cmb_CLIENT_FILING_TYPE.Text)
                 ' strReturnTaxCode keeps the looked-up code only when it differs from the stored
                 ' district tax area code. Otherwise it is empty.
-                If DistrictTaxAreaCode.Text <> strReturnTaxCode Then
-                Else
+                If DistrictTaxAreaCode.Text = strReturnTaxCode Then
                     strReturnTaxCode = ""
                 End If
             End If
@@ -367,7 +366,6 @@ Partial Public Class ClientInformation
             End If
         End With
         isTaxFormInProgress = False
-        Exit Sub
     End Sub
 
     Private Sub ClientInformation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -459,8 +457,6 @@ Partial Public Class ClientInformation
         ' An empty lookup result leaves the current district tax area code unchanged.
         If strTaxCode <> "" Then
             DistrictTaxAreaCode.Text = strTaxCode
-        Else
-            DistrictTaxAreaCode.Text = DistrictTaxAreaCode.Text
         End If
 
     End Sub

@@ -64,7 +64,7 @@ Partial Public Class ClientInformation
                 myMatch = rtemp.Match(DistrictTaxAreaCode.Text)
                 Do While myMatch.Success
                     arrTemp(iIndex) = myMatch.Value
-                    iIndex += CType(1, Byte)
+                    iIndex += 1
                     myMatch = myMatch.NextMatch()
                 Loop
             Catch ex As ArgumentException
@@ -72,7 +72,7 @@ Partial Public Class ClientInformation
             ' Each quarter is compared with the one before it. A missing code is Nothing, which VB
             ' compares as "", so it counts as different from a real code. "(123-1) (123-2) (456-3)
             ' (456-4)" stops at quarter 3 unless both Sch.A and multi-district are checked.
-            For iIndex = CType(1, Byte) To CType(3, Byte)
+            For iIndex = 1 To 3
                 IsDistrictTaxAreaCodeException = arrTemp(iIndex) <> arrTemp(iIndex - 1)
                 If IsDistrictTaxAreaCodeException AndAlso Not (chkSchA.Checked And chkMultiDistricts.Checked) Then
                     MsgBox("This client has Annually Filing and its quarterly district tax area codes of four quarters are different. You have to choose Tax Form Sch.A - Multi District Sales tax form.", MsgBoxStyle.Exclamation, "California Sales and Use Tax System 2009")

@@ -37,7 +37,7 @@ Public Class DistrictTaxAreaCode
         Dim sLocation As Point
         ' PointToScreen adds Location once more, which the next line subtracts.
         sLocation = Me.PointToScreen(Me.Location)
-        sLocation = New Point(CInt(sLocation.X - Me.Location.X), sLocation.Y + cbDistrictTaxAreaCode.Height - Me.Location.Y)
+        sLocation = New Point(sLocation.X - Me.Location.X, sLocation.Y + cbDistrictTaxAreaCode.Height - Me.Location.Y)
         ' If the dialog would pass the bottom of the primary working area, it flips above the
         ' combo. With height 1000, top 900 and dialog 200, it moves to 900 - 21 - 200 = 679.
         If sLocation.Y + sSizeOfForm.Height > (Screen.PrimaryScreen.WorkingArea.Height) Then

@@ -142,8 +142,7 @@ Module MGeneral
                 Dim oDR As DataRow
                 oDR = oConnValue.LoadToDataRow("VERSION", "VERSION", "1=1")
                 oConnValue.Connection.Close()
-                Dim strVersion As String = CStr(oDR(0))
-                Return strVersion
+                Return CStr(oDR(0))
             Else
                 oConnValue.Connection.Close()
                 Return ""

@@ -81,7 +81,7 @@ txt_SALETAX_LINE_55_A.ValueChanged, txt_SALETAX_LINE_55.ValueChanged, txt_SALETA
     Public Sub ProcessControls()
         For Each ctrl As Control In Me.Controls
             If TypeOf ctrl Is Janus.Windows.GridEX.EditControls.NumericEditBox Then
-                aNumericEditBox.Add(DirectCast(ctrl, Janus.Windows.GridEX.EditControls.NumericEditBox).Name, ctrl)
+                aNumericEditBox.Add(ctrl.Name, ctrl)
             End If
         Next
     End Sub
@@ -94,7 +94,7 @@ txt_SALETAX_LINE_55_A.ValueChanged, txt_SALETAX_LINE_55.ValueChanged, txt_SALETA
 
         For Each ctrl As Control In Me.Controls
             If TypeOf ctrl Is Janus.Windows.GridEX.EditControls.NumericEditBox Then
-                aNumericEditBox.Add(DirectCast(ctrl, Janus.Windows.GridEX.EditControls.NumericEditBox).Name, ctrl)
+                aNumericEditBox.Add(ctrl.Name, ctrl)
             End If
         Next
     End Sub
