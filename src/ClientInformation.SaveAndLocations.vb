@@ -22,7 +22,7 @@ Partial Public Class ClientInformation
             Else
                 ' No hides without saving. Cancel, or any other result, leaves the form open with
                 ' the edits.
-                Select Case MessageBox.Show("Do you want to save changes?", "California Sales and Use Tax System 2009", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
+                Select Case MessageBox.Show("Do you want to save changes?", MessageCaption, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
                     Case Windows.Forms.DialogResult.Yes
                         Call Me.SaveToDatabase()
                     Case Windows.Forms.DialogResult.No
@@ -46,7 +46,7 @@ Partial Public Class ClientInformation
     Private Sub SaveToDatabase()
         ' The fuel seller form is refused for filing types 3 and 4.
         If (cmb_CLIENT_FILING_TYPE.Text = CClient.aFilingType(3) Or cmb_CLIENT_FILING_TYPE.Text = CClient.aFilingType(4)) And chkFuelSeller.Checked Then
-            MsgBox("Tax Form 401-GS is not available for Annually or Fical Year Filing. Please change its filing type.", MsgBoxStyle.Exclamation, "California Sales and Use Tax System 2009")
+            MsgBox("Tax Form 401-GS is not available for Annually or Fical Year Filing. Please change its filing type.", MsgBoxStyle.Exclamation, MessageCaption)
             Return
         End If
 
@@ -75,7 +75,7 @@ Partial Public Class ClientInformation
             For iIndex = 1 To 3
                 IsDistrictTaxAreaCodeException = arrTemp(iIndex) <> arrTemp(iIndex - 1)
                 If IsDistrictTaxAreaCodeException AndAlso Not (chkSchA.Checked And chkMultiDistricts.Checked) Then
-                    MsgBox("This client has Annually Filing and its quarterly district tax area codes of four quarters are different. You have to choose Tax Form Sch.A - Multi District Sales tax form.", MsgBoxStyle.Exclamation, "California Sales and Use Tax System 2009")
+                    MsgBox("This client has Annually Filing and its quarterly district tax area codes of four quarters are different. You have to choose Tax Form Sch.A - Multi District Sales tax form.", MsgBoxStyle.Exclamation, MessageCaption)
                     Return
                 End If
             Next iIndex
@@ -89,7 +89,7 @@ Partial Public Class ClientInformation
                 If (Me.txt_CLIENT_BUSINESS_NAME.Text <> "") Then 'client has BUSINESS NAME
                     InsertClientLocation()
                 Else
-                    MsgBox("Please input " + txt_CLIENT_BUSINESS_NAME.AccessibleDescription, MsgBoxStyle.Exclamation, "California Sales and Use Tax System 2009")
+                    MsgBox("Please input " + txt_CLIENT_BUSINESS_NAME.AccessibleDescription, MsgBoxStyle.Exclamation, MessageCaption)
                     txt_CLIENT_BUSINESS_NAME.Focus()
                     Exit Sub
                 End If
@@ -112,7 +112,7 @@ Partial Public Class ClientInformation
                 If (Me.txt_CLIENT_BUSINESS_NAME.Text <> "") Then 'client has BUSINESS NAME
                     UpdateClientLocation()
                 Else
-                    MsgBox("Please input " + txt_CLIENT_BUSINESS_NAME.AccessibleDescription, MsgBoxStyle.Exclamation, "California Sales and Use Tax System 2009")
+                    MsgBox("Please input " + txt_CLIENT_BUSINESS_NAME.AccessibleDescription, MsgBoxStyle.Exclamation, MessageCaption)
                     txt_CLIENT_BUSINESS_NAME.Focus()
                     Exit Sub
                 End If
@@ -214,13 +214,13 @@ Partial Public Class ClientInformation
 
             ' A tax form containing "E" blocks extra locations.
             If (strTaxForm.Contains("E")) Then
-                MsgBox("You should recreate a new client for multi location.", MsgBoxStyle.Exclamation, "California Sales and Use Tax System 2009")
+                MsgBox("You should recreate a new client for multi location.", MsgBoxStyle.Exclamation, MessageCaption)
             Else
                 NewLocation()
             End If
         Else
             If MessageBox.Show("Client must be saved before add new location" & Chr(13) & "Do you want to save now?", _
-            "California Sales and Use Tax System 2009", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
+            MessageCaption, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
                 SaveAll()
             End If
         End If
@@ -250,7 +250,7 @@ Partial Public Class ClientInformation
     Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
         If gexLocation.Row >= 0 Then
             If MsgBox("Are you sure you want to remove the Location and delete all its contents?", _
-            MsgBoxStyle.Question + MsgBoxStyle.YesNo, "California Sales and Use Tax System 2009") = MsgBoxResult.Yes Then
+            MsgBoxStyle.Question + MsgBoxStyle.YesNo, MessageCaption) = MsgBoxResult.Yes Then
                 ' After a delete, single or multi status is recomputed and the grid is reloaded.
                 oDBTools.UpdateSQL("delete from LOCATION where LOCATION_ID=" & gexLocation.GetValue("LOCATION_ID"))
                 UpdateIS_SINGLE(oClient.CLIENT_ID)
@@ -314,7 +314,7 @@ Partial Public Class ClientInformation
     Private Sub ClientInformation_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' A non-empty strReturnTaxCode is offered as a replacement. No keeps the current code.
         If strReturnTaxCode <> "" Then
-            Select Case MsgBox("The selected district tax area code is invalid for this tax period. Do you want to change it to " & strReturnTaxCode & " ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "California Sales and Use Tax System 2009")
+            Select Case MsgBox("The selected district tax area code is invalid for this tax period. Do you want to change it to " & strReturnTaxCode & " ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, MessageCaption)
                 Case vbYes
                     Me.DistrictTaxAreaCode.Text = strReturnTaxCode
             End Select
