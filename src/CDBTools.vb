@@ -123,7 +123,7 @@ Public Class CDBTools
     Public Sub InsertData(ByVal ContainerControl As Control, ByVal TableName As String)
         ''Lay du lieu va gan vao cac doi tu'ong
 
-        Dim oCoomand As OleDbCommand
+        Dim oCommand As OleDbCommand
         Dim oTable As CTable
         Dim i As Integer
         Try
@@ -133,12 +133,12 @@ Public Class CDBTools
             SQL = "insert into " & TableName & _
                 "(" & ArrayFieldName & ") values (" & _
                 ArrayFieldValue & ")"
-            oCoomand = New OleDbCommand(SQL, oCn)
+            oCommand = New OleDbCommand(SQL, oCn)
             oTable = Tables(ContainerControl, TableName)
             For i = 0 To oTable.Fields.Count - 1
-                oCoomand.Parameters.AddWithValue("@p" & i, GetParameterValue(oTable.Fields(i).FieldValue, oTable.Fields(i).FieldType))
+                oCommand.Parameters.AddWithValue("@p" & i, GetParameterValue(oTable.Fields(i).FieldValue, oTable.Fields(i).FieldType))
             Next
-            oCoomand.ExecuteNonQuery()
+            oCommand.ExecuteNonQuery()
         Catch ex As Exception
             MyMsgBox(ex, vbCritical, "InsertData", "Insert Database")
         End Try
@@ -161,11 +161,11 @@ Public Class CDBTools
         Return kq
     End Function
     Public Sub DeleteData(ByVal TableName As String, Optional ByVal Condition As String = "")
-        Dim oCoomand As OleDbCommand
+        Dim oCommand As OleDbCommand
         Try
             SQL = "delete from " & TableName & IIf(Condition = "", "", " where " & Condition)
-            oCoomand = New OleDbCommand(SQL, oCn)
-            oCoomand.ExecuteNonQuery()
+            oCommand = New OleDbCommand(SQL, oCn)
+            oCommand.ExecuteNonQuery()
         Catch ex As Exception
             MyMsgBox(ex, vbCritical, "DeleteData", "Delete Database")
         End Try
@@ -202,19 +202,19 @@ Public Class CDBTools
     End Function
 
     Public Sub InsertSQL(ByVal SQL As String)
-        Dim oCoomand As OleDbCommand
+        Dim oCommand As OleDbCommand
         Try
-            oCoomand = New OleDbCommand(SQL, oCn)
-            oCoomand.ExecuteNonQuery()
+            oCommand = New OleDbCommand(SQL, oCn)
+            oCommand.ExecuteNonQuery()
         Catch ex As Exception
             MyMsgBox(ex, vbCritical, "InsertSQL", "Insert Database")
         End Try
     End Sub
     Public Sub UpdateSQL(ByVal SQL As String)
-        Dim oCoomand As OleDbCommand
+        Dim oCommand As OleDbCommand
         Try
-            oCoomand = New OleDbCommand(SQL, oCn)
-            oCoomand.ExecuteNonQuery()
+            oCommand = New OleDbCommand(SQL, oCn)
+            oCommand.ExecuteNonQuery()
         Catch ex As Exception
             MyMsgBox(ex, vbCritical, "UpdateSQL", "Update Database")
         End Try

@@ -263,13 +263,13 @@ Partial Public Class ClientInformation
     ''' The client is single exactly when no non-master location remains. Both the database row and
     ''' oClient are updated.
     ''' </summary>
-    Public Sub UpdateIS_SINGLE(ByVal strCLIEN_ID As String)
-        Dim oDS As DataSet = oDBTools.LoadToDataset("LOCATION", "LOCATION_ID", "CLIENT_ID=" & strCLIEN_ID & " and MASTER='NO'")
+    Public Sub UpdateIS_SINGLE(ByVal strCLIENT_ID As String)
+        Dim oDS As DataSet = oDBTools.LoadToDataset("LOCATION", "LOCATION_ID", "CLIENT_ID=" & strCLIENT_ID & " and MASTER='NO'")
         If oDS.Tables(0).Rows.Count = 0 Then
-            oDBTools.UpdateSQL("update CLIENT set IS_SINGLE = '" & "YES" & "' where CLIENT_ID = " & strCLIEN_ID)
+            oDBTools.UpdateSQL("update CLIENT set IS_SINGLE = '" & "YES" & "' where CLIENT_ID = " & strCLIENT_ID)
             oClient.IS_SINGLE = "YES"
         Else
-            oDBTools.UpdateSQL("update CLIENT set IS_SINGLE = '" & "NO" & "' where CLIENT_ID = " & strCLIEN_ID)
+            oDBTools.UpdateSQL("update CLIENT set IS_SINGLE = '" & "NO" & "' where CLIENT_ID = " & strCLIENT_ID)
             oClient.IS_SINGLE = "NO"
         End If
     End Sub

@@ -228,8 +228,8 @@ Module MGeneral
         Dim bAns As Boolean = False
 
         Try
-            Using objReader As New StreamWriter(FullPath)
-                objReader.Write(strData)
+            Using objWriter As New StreamWriter(FullPath)
+                objWriter.Write(strData)
             End Using
             bAns = True
         Catch ex As Exception
@@ -310,16 +310,16 @@ Module MGeneral
         tmpArray(3) = "000"
         tmpArray(4) = "000"
 
-        Dim dt As DataRow
-        dt = MainForm.oDBTools.LoadToDataRow("ZIPCODE", "CITY,COUNTYNAME", "ZIPCODE='" & Replace(zipcode, "'", "''") & "'")
+        Dim oDR As DataRow
+        oDR = MainForm.oDBTools.LoadToDataRow("ZIPCODE", "CITY,COUNTYNAME", "ZIPCODE='" & Replace(zipcode, "'", "''") & "'")
         Dim ds As DataSet
         Dim strCity As String
         Dim strCounty As String
         Dim strTaxCode As String
 
-        If Not dt Is Nothing Then
-            strCity = CStr(dt.Item("CITY"))
-            strCounty = CStr(dt.Item("COUNTYNAME"))
+        If Not oDR Is Nothing Then
+            strCity = CStr(oDR.Item("CITY"))
+            strCounty = CStr(oDR.Item("COUNTYNAME"))
             ' Single quotes are doubled so a city or county name cannot break the SQL literal.
             ds = MainForm.oDBTools.LoadToDataset("LOCALCODE", "*", "DISTRICT_TAX_NAME LIKE 'city of " & Replace(strCity, "'", "''") & "%'")
             If ds.Tables("LOCALCODE").Rows.Count <> 0 Then
@@ -364,7 +364,7 @@ Module MGeneral
             Return strTaxCode
         Else
             Return ""
-        End If  'If Not dt Is Nothing
+        End If  'If Not oDR Is Nothing
     End Function
 
     Public Function getCounty(ByVal zipcode As String)

@@ -28,28 +28,28 @@ Partial Public Class WorkSheetSalesTax2
                         "68_C"}
 
     Private Sub cmdAddDuductionsA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddDuductionsA.Click
-        Dim cri As New AddOtherDeductions
-        cri.Text = "Add other Deductions to Column A"    ' changes to the title here
-        cri.OtherDeductions = txt_TAXRETURN_OTHER_A.Text
-        cri.TotalOtherDeductions = txt_SALETAX_LINE_90_A.Text
-        If cri.ShowDialog() = DialogResult.OK Then
-            txt_SALETAX_LINE_90_A.Text = cri.TotalOtherDeductions
-            txt_TAXRETURN_OTHER_A.Text = cri.OtherDeductions
+        Dim frm_AddOtherDeductions As New AddOtherDeductions
+        frm_AddOtherDeductions.Text = "Add other Deductions to Column A"    ' changes to the title here
+        frm_AddOtherDeductions.OtherDeductions = txt_TAXRETURN_OTHER_A.Text
+        frm_AddOtherDeductions.TotalOtherDeductions = txt_SALETAX_LINE_90_A.Text
+        If frm_AddOtherDeductions.ShowDialog() = DialogResult.OK Then
+            txt_SALETAX_LINE_90_A.Text = frm_AddOtherDeductions.TotalOtherDeductions
+            txt_TAXRETURN_OTHER_A.Text = frm_AddOtherDeductions.OtherDeductions
         End If
-        cri.Dispose()
+        frm_AddOtherDeductions.Dispose()
         cmdAddDuductionsB.Focus()
     End Sub
 
     Private Sub cmdAddDuductionsB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddDuductionsB.Click
-        Dim cri As New AddOtherDeductions
-        cri.Text = "Add other Deductions to Column B"    ' changes to the title here
-        cri.OtherDeductions = txt_TAXRETURN_OTHER.Text
-        cri.TotalOtherDeductions = txt_SALETAX_LINE_90.Text
-        If cri.ShowDialog() = DialogResult.OK Then
-            txt_SALETAX_LINE_90.Text = cri.TotalOtherDeductions
-            txt_TAXRETURN_OTHER.Text = cri.OtherDeductions
+        Dim frm_AddOtherDeductions As New AddOtherDeductions
+        frm_AddOtherDeductions.Text = "Add other Deductions to Column B"    ' changes to the title here
+        frm_AddOtherDeductions.OtherDeductions = txt_TAXRETURN_OTHER.Text
+        frm_AddOtherDeductions.TotalOtherDeductions = txt_SALETAX_LINE_90.Text
+        If frm_AddOtherDeductions.ShowDialog() = DialogResult.OK Then
+            txt_SALETAX_LINE_90.Text = frm_AddOtherDeductions.TotalOtherDeductions
+            txt_TAXRETURN_OTHER.Text = frm_AddOtherDeductions.OtherDeductions
         End If
-        cri.Dispose()
+        frm_AddOtherDeductions.Dispose()
         txt_TAXRETURN_ROUNDING.Focus()
     End Sub
 
